@@ -602,11 +602,11 @@ Public Class Declaracoes
         ' String.Empty is returned for any code outside the list below.
         QuarodorFramework_Mostrar_Retorno_NFCe = String.Empty
 
-        ' Only these fifteen codes reach the Select. -6, -11, -12, -21, -30, -31, -100 and -120 to
-        ' -123 have their own Case but are not listed here, so they return an empty string, and a
-        ' Case takes effect only once its code is added to this list. The close call's documented
-        ' -27, -252, -253 and -254 also fall outside the list and give an empty string.
-        If iRetorno = 1 Or iRetorno = 0 Or iRetorno = -1 Or iRetorno = -2 Or iRetorno = -3 Or iRetorno = -4 Or iRetorno = -5 Or iRetorno = -135 Or iRetorno = -134 Or iRetorno = -133 Or iRetorno = -132 Or iRetorno = -131 Or iRetorno = -130 Or iRetorno = -99 Or iRetorno = -52 Then
+        ' Only the codes listed here reach the Select, so a Case takes effect only once its code is
+        ' also in this list. The close call's documented -27, -252, -253 and -254 fall outside the
+        ' list and give an empty string.
+        If iRetorno = 1 Or iRetorno = 0 Or iRetorno = -1 Or iRetorno = -2 Or iRetorno = -3 Or iRetorno = -4 Or iRetorno = -5 Or iRetorno = -135 Or iRetorno = -134 Or iRetorno = -133 Or iRetorno = -132 Or iRetorno = -131 Or iRetorno = -130 Or iRetorno = -99 Or iRetorno = -52 _
+            Or iRetorno = -6 Or iRetorno = -11 Or iRetorno = -12 Or iRetorno = -21 Or iRetorno = -30 Or iRetorno = -31 Or iRetorno = -100 Or iRetorno = -120 Or iRetorno = -121 Or iRetorno = -122 Or iRetorno = -123 Then
 
             Select Case iRetorno
                 'Codigos de retorno de Comunicação
