@@ -148,7 +148,7 @@ int rStatusWS_NFCe_Quarodor(void)
 
 typedef struct { int pct; double v; } Ajuste;            /* v == 0: none */
 typedef struct {
-    char desc[128], cod[64], un[16], aliq[16];
+    char desc[128], cod[64], un[16];
     double qtd, preco;
     Ajuste desconto, acrescimo;
     int cancelado;
@@ -313,6 +313,7 @@ int aCFVender_NFCe_Quarodor(const char *aliquota, const char *quantidade, const 
     Ajuste a = { 0, 0 };
     int acrescimo = 0;
     memset(&it, 0, sizeof it);
+    (void)aliquota; /* no tax is computed on the receipt */
     if (cupom.fase != 1)
         return fora_de_fase(-132);
     it.qtd = 1;
@@ -329,7 +330,6 @@ int aCFVender_NFCe_Quarodor(const char *aliquota, const char *quantidade, const 
     snprintf(it.desc, sizeof it.desc, "%s", descricao);
     snprintf(it.cod, sizeof it.cod, "%s", S(codigo));
     snprintf(it.un, sizeof it.un, "%s", S(unidade));
-    snprintf(it.aliq, sizeof it.aliq, "%s", S(aliquota));
     cupom.itens[cupom.n_itens++] = it;
     return 1;
 }
