@@ -26,6 +26,11 @@
 
 /* ---- registry ---- */
 
+static int e_da_chave(const char *linha, const char *chave, size_t n)
+{
+    return strncasecmp(linha, chave, n) == 0 && linha[n] == '=';
+}
+
 static int reg_ler(const char *chave, char *valor, size_t tam)
 {
     char linha[1024];
@@ -34,7 +39,7 @@ static int reg_ler(const char *chave, char *valor, size_t tam)
     if (!f)
         return 0;
     while (fgets(linha, sizeof linha, f)) {
-        if (strncasecmp(linha, chave, n) == 0 && linha[n] == '=') {
+        if (e_da_chave(linha, chave, n)) {
             linha[strcspn(linha, "\r\n")] = 0;
             snprintf(valor, tam, "%s", linha + n + 1);
             fclose(f);
@@ -49,12 +54,12 @@ static int reg_gravar(const char *chave, const char *valor)
 {
     char linha[1024], *resto = NULL;
     size_t n = strlen(chave), tam = 0;
-    FILE *m = open_memstream(&resto, &tam), *f = fopen(REGISTRO, "r");
+    FILE *m = open_memstream(&resto, &tam), *f;
     if (!m)
         return 0;
-    if (f) {
+    if ((f = fopen(REGISTRO, "r"))) {
         while (fgets(linha, sizeof linha, f))
-            if (!(strncasecmp(linha, chave, n) == 0 && linha[n] == '='))
+            if (!e_da_chave(linha, chave, n))
                 fputs(linha, m);
         fclose(f);
     }
@@ -219,6 +224,20 @@ static int tipo_ajuste(const char *t, int *pct)
     return acrescimo;
 }
 
+/* An optional discount or surcharge: none when tipo is empty; 0 for a wrong type or value. */
+static int ajuste_opcional(const char *tipo, const char *valor, Ajuste *desconto, Ajuste *acrescimo)
+{
+    Ajuste a = { 0, 0 };
+    int e_acrescimo = 0;
+    if (*S(tipo)) {
+        e_acrescimo = tipo_ajuste(tipo, &a.pct);
+        if (e_acrescimo < 0 || !numero(S(valor), &a.v))
+            return 0;
+    }
+    *(e_acrescimo ? acrescimo : desconto) = a;
+    return 1;
+}
+
 static double valor_ajuste(Ajuste a, double base)
 {
     return r2(a.pct ? base * a.v / 100 : a.v);
@@ -265,12 +284,16 @@ static int fora_de_fase(int codigo)
     return cupom.fase == 0 ? -131 : codigo;
 }
 
-static Item *item_vigente(const char *numero_item)
+/* The item calls: phase 1 and an item that exists and is not cancelled (-11 otherwise). */
+static int item_na_venda(const char *numero_item, Item **it)
 {
     int i = indice(S(numero_item));
+    if (cupom.fase != 1)
+        return fora_de_fase(-132);
     if (i < 1 || i > cupom.n_itens || cupom.itens[i - 1].cancelado)
-        return NULL;
-    return &cupom.itens[i - 1];
+        return -11;
+    *it = &cupom.itens[i - 1];
+    return 1;
 }
 
 static Pagamento *pagamento(const char *forma, int criar)
@@ -310,23 +333,14 @@ int aCFVender_NFCe_Quarodor(const char *aliquota, const char *quantidade, const 
                             const char *unidade, const char *descricao)
 {
     Item it;
-    Ajuste a = { 0, 0 };
-    int acrescimo = 0;
     memset(&it, 0, sizeof it);
     (void)aliquota; /* no tax is computed on the receipt */
     if (cupom.fase != 1)
         return fora_de_fase(-132);
     it.qtd = 1;
-    if (!*S(descricao) || !numero(S(preco), &it.preco) || (*S(quantidade) && !numero(quantidade, &it.qtd)))
+    if (!*S(descricao) || !numero(S(preco), &it.preco) || (*S(quantidade) && !numero(quantidade, &it.qtd))
+        || !ajuste_opcional(tipo, valor, &it.desconto, &it.acrescimo) || cupom.n_itens == MAX_ITENS)
         return -99;
-    if (*S(tipo)) {
-        acrescimo = tipo_ajuste(tipo, &a.pct);
-        if (acrescimo < 0 || !numero(S(valor), &a.v))
-            return -99;
-    }
-    if (cupom.n_itens == MAX_ITENS)
-        return -99;
-    *(acrescimo ? &it.acrescimo : &it.desconto) = a;
     snprintf(it.desc, sizeof it.desc, "%s", descricao);
     snprintf(it.cod, sizeof it.cod, "%s", S(codigo));
     snprintf(it.un, sizeof it.un, "%s", S(unidade));
@@ -338,10 +352,9 @@ static int lancar_ajuste(const char *numero_item, const char *tipo, const char *
 {
     Ajuste a = { 0, 0 };
     Item *it;
-    if (cupom.fase != 1)
-        return fora_de_fase(-132);
-    if (!(it = item_vigente(numero_item)))
-        return -11;
+    int r;
+    if ((r = item_na_venda(numero_item, &it)) != 1)
+        return r;
     if (tipo_ajuste(S(tipo), &a.pct) != acrescimo || !numero(S(valor), &a.v))
         return -99;
     *(acrescimo ? &it->acrescimo : &it->desconto) = a;
@@ -362,10 +375,9 @@ static int cancelar_ajuste(const char *numero_item, int acrescimo)
 {
     Ajuste *a;
     Item *it;
-    if (cupom.fase != 1)
-        return fora_de_fase(-132);
-    if (!(it = item_vigente(numero_item)))
-        return -11;
+    int r;
+    if ((r = item_na_venda(numero_item, &it)) != 1)
+        return r;
     a = acrescimo ? &it->acrescimo : &it->desconto;
     if (a->v == 0)
         return -21;
@@ -387,10 +399,9 @@ int aCFCancelarItemParcial_NFCe_Quarodor(const char *numero_item, const char *qu
 {
     double q = 0;
     Item *it;
-    if (cupom.fase != 1)
-        return fora_de_fase(-132);
-    if (!(it = item_vigente(numero_item)))
-        return -11;
+    int r;
+    if ((r = item_na_venda(numero_item, &it)) != 1)
+        return r;
     if (*S(quantidade) && !numero(quantidade, &q))
         return -99;
     if (q - it->qtd > 1e-9)
@@ -409,20 +420,15 @@ int aCFCancelarItem_NFCe_Quarodor(const char *numero_item)
 
 int aCFTotalizar_NFCe_Quarodor(const char *tipo, const char *valor)
 {
-    Ajuste a = { 0, 0 };
-    int acrescimo = 0, i;
+    int i;
     if (cupom.fase != 1)
         return fora_de_fase(-133);
     for (i = 0; i < cupom.n_itens && cupom.itens[i].cancelado; i++)
         ;
     if (i == cupom.n_itens)
         return -30;
-    if (*S(tipo)) {
-        acrescimo = tipo_ajuste(tipo, &a.pct);
-        if (acrescimo < 0 || !numero(S(valor), &a.v))
-            return -99;
-    }
-    *(acrescimo ? &cupom.acrescimo : &cupom.desconto) = a;
+    if (!ajuste_opcional(tipo, valor, &cupom.desconto, &cupom.acrescimo))
+        return -99;
     cupom.fase = 2;
     return 1;
 }
