@@ -113,16 +113,21 @@ Public MustInherit Class ComPrograma
         Assert.Equal(1, aCFVender_NFCe_Quarodor("18,00", quantidade, preco, "", "", "1", "UN", "Item"))
     End Sub
 
+    ''' <summary>Opens an NFC-e of 10,00, paid in full, ready to be closed.</summary>
+    Protected Shared Sub ProntaParaEncerrar()
+        AbrirNFCe()
+        Vender("10,00")
+        Assert.Equal(1, aCFTotalizar_NFCe_Quarodor("", ""))
+        Assert.Equal(1, aCFEfetuarPagamento_NFCe_Quarodor("Dinheiro", "10,00"))
+    End Sub
+
     Protected Shared Function Impresso() As String
         Return File.ReadAllText(Impressora)
     End Function
 
     ''' <summary>Issues an NFC-e of 10,00 and returns the number and the access key printed on it.</summary>
     Protected Shared Function Emitir() As String()
-        AbrirNFCe()
-        Vender("10,00")
-        Assert.Equal(1, aCFTotalizar_NFCe_Quarodor("", ""))
-        Assert.Equal(1, aCFEfetuarPagamento_NFCe_Quarodor("Dinheiro", "10,00"))
+        ProntaParaEncerrar()
         Assert.Equal(1, tCFEncerrar_NFCe_Quarodor(""))
         Dim nota = Text.RegularExpressions.Regex.Match(Impresso(), "Número: (\d{9}) Série: 001 .*\n.*\n<c>((\d{4} ){10}\d{4})</c>")
         Assert.True(nota.Success, Impresso())

@@ -156,10 +156,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job18_Encerrar_ImprimeONFCe()
-        AbrirNFCe()
-        Vender("10,00")
-        aCFTotalizar_NFCe_Quarodor("", "")
-        aCFEfetuarPagamento_NFCe_Quarodor("Dinheiro", "10,00")
+        ProntaParaEncerrar()
         Assert.Equal({Sucesso}, Enviar("MétodoTCFEncerrarNFCeQuarodorToolStripMenuItem", "TB_Mensagem", "Volte sempre"))
         Assert.Equal(0, rCFVerificarStatus_NFCe_Quarodor())
         Assert.Matches("VALOR TOTAL R\$ 10,00\n(.*\n)*Volte sempre\n<c>Número: \d{9} Série: 001 ", Impresso())
