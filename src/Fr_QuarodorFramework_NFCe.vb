@@ -107,7 +107,7 @@ Public Class FR_QuarodorFramework_NFCe
         ' The whole receipt goes out in a single call: bitmap, body, cancellation text, then
         ' footer. The result is only reported, never acted on.
         retorno = DFW.Declaracoes.iImprimirTexto_DUAL_QuarodorFramework(strImprimeBitmap & strTexto & strCancelamento & _
-        "<c>Número:00000089 Série:0 Emissão:00/00/2000 00:00:00<c><l></l>" & _
+        "<c>Número:00000089 Série:0 Emissão:00/00/2000 00:00:00</c><l></l>" & _
         "<ce>Via Consumidor</ce><l></l>" & _
         "Consulte pela Chave de Acesso em: http://www.nfce-consulta.example<l></l>" & _
         "<ce>CHAVE DE ACESSO</ce><l></l>" & _
@@ -140,8 +140,8 @@ Public Class FR_QuarodorFramework_NFCe
         strValor.Length = 100
         retorno = DFW.Declaracoes.regRetornarValor_NFCe_Quarodor(resposta, strValor)
 
-        ' Only the return code is shown. The text written into strValor is never displayed.
-        MessageBox.Show(DFW.Declaracoes.QuarodorFramework_Mostrar_Retorno_NFCe(retorno), "Quarodor DLL Framework", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' The return code's text is shown, followed by the value written into strValor when the call succeeds.
+        MessageBox.Show(DFW.Declaracoes.QuarodorFramework_Mostrar_Retorno_NFCe(retorno) + If(retorno = 1, vbCrLf + "Valor: " + strValor.ToString(), ""), "Quarodor DLL Framework", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub MétodoRCFVerificarStatusNFCeQuarodorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MétodoRCFVerificarStatusNFCeQuarodorToolStripMenuItem.Click

@@ -72,7 +72,7 @@ Public Class JobTests
     <Fact>
     Public Sub Job07_LerChave()
         regAlterarValor_NFCe_Quarodor("CONFIGURACAO\EmpPK", "KEY")
-        Assert.Equal({Sucesso}, Clicar("MétodoRegRetornarValorNFCeQuarodorToolStripMenuItem", "CONFIGURACAO\EmpPK"))
+        Assert.Equal({Sucesso & vbCrLf & "Valor: KEY"}, Clicar("MétodoRegRetornarValorNFCeQuarodorToolStripMenuItem", "CONFIGURACAO\EmpPK"))
         Assert.Equal({"-2 - Chave inválida!"}, Clicar("MétodoRegRetornarValorNFCeQuarodorToolStripMenuItem", "CONFIGURACAO\Nenhuma"))
     End Sub
 
