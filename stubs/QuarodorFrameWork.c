@@ -480,8 +480,7 @@ static void chave_acesso(int nnf, const struct tm *t, char *chave)
 {
     char cnpj[256] = "", digitos[15] = "00000000000000";
     int i, j, soma = 0, peso = 2, dv;
-    if (!reg_ler("NFCE\\CONFIGURACAO\\EmpCNPJ", cnpj, sizeof cnpj))
-        cnpj[0] = 0;
+    reg_ler("NFCE\\CONFIGURACAO\\EmpCNPJ", cnpj, sizeof cnpj); /* left empty while no CNPJ is set */
     for (i = (int)strlen(cnpj) - 1, j = 13; i >= 0 && j >= 0; i--)
         if (cnpj[i] >= '0' && cnpj[i] <= '9')
             digitos[j--] = cnpj[i];
