@@ -36,7 +36,7 @@ Partial Class FR_QuarodorFramework_NFCe
         Me.VenderItemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MétodoACFVenderNFCeQuarodorToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DescontoEAcréscimoDeItemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MétodoACFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MétodoACFLancarDescontoItemNFCeQuarodorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CancelarItemParcialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MétodoACFCancelarItemParcialNFCeQuarodorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -152,16 +152,16 @@ Partial Class FR_QuarodorFramework_NFCe
         '
         'DescontoEAcréscimoDeItemToolStripMenuItem
         '
-        Me.DescontoEAcréscimoDeItemToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MétodoACFToolStripMenuItem, Me.MétodoACFLancarDescontoItemNFCeQuarodorToolStripMenuItem})
+        Me.DescontoEAcréscimoDeItemToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem, Me.MétodoACFLancarDescontoItemNFCeQuarodorToolStripMenuItem})
         Me.DescontoEAcréscimoDeItemToolStripMenuItem.Name = "DescontoEAcréscimoDeItemToolStripMenuItem"
         Me.DescontoEAcréscimoDeItemToolStripMenuItem.Size = New System.Drawing.Size(296, 22)
         Me.DescontoEAcréscimoDeItemToolStripMenuItem.Text = "Desconto e Acréscimo de Item"
         '
-        'MétodoACFToolStripMenuItem
+        'MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem
         '
-        Me.MétodoACFToolStripMenuItem.Name = "MétodoACFToolStripMenuItem"
-        Me.MétodoACFToolStripMenuItem.Size = New System.Drawing.Size(335, 22)
-        Me.MétodoACFToolStripMenuItem.Text = "Método aCFLancarAcrescimoItem_NFCe_Quarodor"
+        Me.MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem.Name = "MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem"
+        Me.MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem.Size = New System.Drawing.Size(335, 22)
+        Me.MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem.Text = "Método aCFLancarAcrescimoItem_NFCe_Quarodor"
         '
         'MétodoACFLancarDescontoItemNFCeQuarodorToolStripMenuItem
         '
@@ -366,7 +366,7 @@ Partial Class FR_QuarodorFramework_NFCe
     Friend WithEvents CancelarDescontoOuAcréscimoDeItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CancelamentoDaNFCeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EstornarPagamentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MétodoACFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MétodoACFLancarDescontoItemNFCeQuarodorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MétodoACFCancelarItemParcialNFCeQuarodorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MétodoACFCancelarItemNFCeQuarodorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

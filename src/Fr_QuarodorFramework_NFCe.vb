@@ -171,7 +171,7 @@ Public Class FR_QuarodorFramework_NFCe
         End If
     End Sub
 
-    Private Sub MétodoACFToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MétodoACFToolStripMenuItem.Click
+    Private Sub MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem.Click
         FR_aCFLancarAcrescimoItem_NFCe_Quarodor.Show()
     End Sub
 

@@ -96,7 +96,7 @@ Public Class JobTests
     Public Sub Job10_AcrescimoNoItem()
         AbrirNFCe()
         Vender("5,00")
-        Assert.Equal({Sucesso}, Enviar("MétodoACFToolStripMenuItem", "CB_TipoAcres", "A$", "TB_ValorAcres", "1,00"))
+        Assert.Equal({Sucesso}, Enviar("MétodoACFLancarAcrescimoItemNFCeQuarodorToolStripMenuItem", "CB_TipoAcres", "A$", "TB_ValorAcres", "1,00"))
     End Sub
 
     <Fact>
