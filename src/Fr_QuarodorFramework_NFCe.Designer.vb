@@ -56,7 +56,7 @@ Partial Class FR_QuarodorFramework_NFCe
         Me.MétodoACFEstornarPagamentoNFCeQuarodorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestarImpressoraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TestaServidorrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TestaServidorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusCupomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MétodoRCFVerificarStatusNFCeQuarodorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VersãoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -274,7 +274,7 @@ Partial Class FR_QuarodorFramework_NFCe
         '
         'TestarToolStripMenuItem
         '
-        Me.TestarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestarImpressoraToolStripMenuItem, Me.TestaServidorrToolStripMenuItem, Me.StatusCupomToolStripMenuItem})
+        Me.TestarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestarImpressoraToolStripMenuItem, Me.TestaServidorToolStripMenuItem, Me.StatusCupomToolStripMenuItem})
         Me.TestarToolStripMenuItem.Name = "TestarToolStripMenuItem"
         Me.TestarToolStripMenuItem.Size = New System.Drawing.Size(51, 20)
         Me.TestarToolStripMenuItem.Text = "Testar"
@@ -285,11 +285,11 @@ Partial Class FR_QuarodorFramework_NFCe
         Me.TestarImpressoraToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.TestarImpressoraToolStripMenuItem.Text = "Testar Impressora"
         '
-        'TestaServidorrToolStripMenuItem
+        'TestaServidorToolStripMenuItem
         '
-        Me.TestaServidorrToolStripMenuItem.Name = "TestaServidorrToolStripMenuItem"
-        Me.TestaServidorrToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
-        Me.TestaServidorrToolStripMenuItem.Text = "Testa Servidor"
+        Me.TestaServidorToolStripMenuItem.Name = "TestaServidorToolStripMenuItem"
+        Me.TestaServidorToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.TestaServidorToolStripMenuItem.Text = "Testa Servidor"
         '
         'StatusCupomToolStripMenuItem
         '
@@ -353,7 +353,7 @@ Partial Class FR_QuarodorFramework_NFCe
     Friend WithEvents MétodoACFEfetuarPagamentoNFCeQuarodorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MétodoTCFEncerrarNFCeQuarodorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestarImpressoraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TestaServidorrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestaServidorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VersãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConfigurarDadosClienteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -64,7 +64,7 @@ Public Class FR_QuarodorFramework_NFCe
         FR_tCFEncerrar_NFCe_Quarodor.Show()
     End Sub
 
-    Private Sub TestaServidorrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestaServidorrToolStripMenuItem.Click
+    Private Sub TestaServidorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestaServidorToolStripMenuItem.Click
         Dim retorno As Integer
         ' The result is a library code. Only its translated text is shown, whether it is success
         ' or failure.

@@ -187,7 +187,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job22_TestarServidor()
-        Assert.Equal({Sucesso}, Clicar("TestaServidorrToolStripMenuItem"))
+        Assert.Equal({Sucesso}, Clicar("TestaServidorToolStripMenuItem"))
     End Sub
 
     <Fact>
