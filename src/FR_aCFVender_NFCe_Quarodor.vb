@@ -13,7 +13,7 @@ Public Class FR_aCFVender_NFCe_Quarodor
 
         '=====================================================================================
         'ALIQUOTAS
-        Dim iAliquotas As String = TB_cargatribut.Text
+        Dim sAliquota As String = TB_cargatribut.Text
         '=====================================================================================
 
         '=====================================================================================
@@ -35,7 +35,7 @@ Public Class FR_aCFVender_NFCe_Quarodor
         '=====================================================================================
 
         '=====================================================================================
-        iRetorno = DFW.Declaracoes.aCFVender_NFCe_Quarodor(iAliquotas, sQtd, sValor, sTpDescAcresc, sVlrDescAcresc, sCodigo, sUnidade, sDescricao)
+        iRetorno = DFW.Declaracoes.aCFVender_NFCe_Quarodor(sAliquota, sQtd, sValor, sTpDescAcresc, sVlrDescAcresc, sCodigo, sUnidade, sDescricao)
         ' The return code is turned into text and shown with the Information icon whatever its
         ' value, so only the wording tells a rejection from a success.
         MessageBox.Show(DFW.Declaracoes.QuarodorFramework_Mostrar_Retorno_NFCe(iRetorno), "Quarodor DLL Framework", MessageBoxButtons.OK, MessageBoxIcon.Information)
