@@ -10,7 +10,6 @@ Public Class FR_tCFEncerrar_NFCe_Quarodor
         Dim StrMsgPromocional As String
         Dim iRetorno As Integer
 
-        StrMsgPromocional = Space(5000)
         StrMsgPromocional = TB_Mensagem.Text
 
         ' An empty box sends an empty string; the declaration marks the message as optional.
