@@ -4,7 +4,7 @@ Public Class FR_aCFEstornarPagamento_NFCe_Quarodor
 
     Private Sub BT_Enviar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Enviar.Click
 
-        Dim Retorno As String
+        Dim Retorno As Integer
         Dim FormaEstornada As String
         Dim FormaEfetivada As String
         Dim Valor As String
