@@ -499,6 +499,7 @@ int tCFEncerrar_NFCe_Quarodor(const char *mensagem)
 {
     char *txt = NULL, a[32], b[32], c[32], chave[45], quando[32];
     size_t tam = 0;
+    double sub, tot;
     time_t agora = time(NULL);
     struct tm t = *localtime(&agora);
     int i, nnf = n_notas + 1;
@@ -508,6 +509,8 @@ int tCFEncerrar_NFCe_Quarodor(const char *mensagem)
     if (!(m = open_memstream(&txt, &tam)))
         return 0;
     chave_acesso(nnf, &t, chave);
+    sub = subtotal();
+    tot = total();
     strftime(quando, sizeof quando, "%d/%m/%Y %H:%M:%S", &t);
     fprintf(m, "<ce>DANFE NFC-e - Documento Auxiliar da Nota Fiscal de Consumidor Eletrônica</ce><l></l>"
                "------------------------------------------------<l></l>"
@@ -522,16 +525,16 @@ int tCFEncerrar_NFCe_Quarodor(const char *mensagem)
         if (!it->cancelado && it->acrescimo.v)
             fprintf(m, "<c>    Acréscimo +%s</c><l></l>", reais(valor_ajuste(it->acrescimo, bt), a));
     }
-    fprintf(m, "------------------------------------------------<l></l>SUBTOTAL R$ %s<l></l>", reais(subtotal(), a));
+    fprintf(m, "------------------------------------------------<l></l>SUBTOTAL R$ %s<l></l>", reais(sub, a));
     if (cupom.desconto.v)
-        fprintf(m, "DESCONTO R$ -%s<l></l>", reais(valor_ajuste(cupom.desconto, subtotal()), a));
+        fprintf(m, "DESCONTO R$ -%s<l></l>", reais(valor_ajuste(cupom.desconto, sub), a));
     if (cupom.acrescimo.v)
-        fprintf(m, "ACRÉSCIMO R$ +%s<l></l>", reais(valor_ajuste(cupom.acrescimo, subtotal()), a));
-    fprintf(m, "VALOR TOTAL R$ %s<l></l>FORMA DE PAGAMENTO Valor Pago<l></l>", reais(total(), a));
+        fprintf(m, "ACRÉSCIMO R$ +%s<l></l>", reais(valor_ajuste(cupom.acrescimo, sub), a));
+    fprintf(m, "VALOR TOTAL R$ %s<l></l>FORMA DE PAGAMENTO Valor Pago<l></l>", reais(tot, a));
     for (i = 0; i < cupom.n_pagtos; i++)
         if (cupom.pagtos[i].valor)
             fprintf(m, "%s %s<l></l>", cupom.pagtos[i].forma, reais(cupom.pagtos[i].valor, a));
-    fprintf(m, "TROCO R$ %s<l></l>------------------------------------------------<l></l>", reais(r2(pago() - total()), c));
+    fprintf(m, "TROCO R$ %s<l></l>------------------------------------------------<l></l>", reais(r2(pago() - tot), c));
     if (*S(mensagem))
         fprintf(m, "%s<l></l>", mensagem);
     fprintf(m, "<c>Número: %09d Série: %03d Emissão: %s</c><l></l><ce>CHAVE DE ACESSO</ce><l></l><c>", nnf, 1, quando);
